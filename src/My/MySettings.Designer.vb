@@ -45,3 +45,16 @@ Namespace My
         End Property
     End Class
 End Namespace
+
+Namespace My
+
+    <Global.Microsoft.VisualBasic.HideModuleNameAttribute()> _
+    Friend Module MySettingsProperty
+
+        Friend ReadOnly Property Settings() As Global.DropVoltageCalcProgram_v001.My.MySettings
+            Get
+                Return Global.DropVoltageCalcProgram_v001.My.MySettings.Default
+            End Get
+        End Property
+    End Module
+End Namespace
