@@ -547,14 +547,14 @@ Partial Public Class Form1
         '
         Me.lblDropVJudge.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.lblDropVJudge.Location = New System.Drawing.Point(88, 40)
-        Me.lblDropVJudge.Size = New System.Drawing.Size(48, 18)
+        Me.lblDropVJudge.Size = New System.Drawing.Size(52, 18)
         Me.lblDropVJudge.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'lblStdeV
         '
         Me.lblStdeV.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.lblStdeV.Location = New System.Drawing.Point(138, 40)
-        Me.lblStdeV.Size = New System.Drawing.Size(30, 18)
+        Me.lblStdeV.Location = New System.Drawing.Point(142, 40)
+        Me.lblStdeV.Size = New System.Drawing.Size(28, 18)
         Me.lblStdeV.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'Label17
@@ -566,15 +566,15 @@ Partial Public Class Form1
         'lblLimitIJudge
         '
         Me.lblLimitIJudge.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.lblLimitIJudge.Location = New System.Drawing.Point(252, 40)
-        Me.lblLimitIJudge.Size = New System.Drawing.Size(48, 18)
+        Me.lblLimitIJudge.Location = New System.Drawing.Point(250, 40)
+        Me.lblLimitIJudge.Size = New System.Drawing.Size(52, 18)
         Me.lblLimitIJudge.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'lblStdLimitI
         '
         Me.lblStdLimitI.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.lblStdLimitI.Location = New System.Drawing.Point(302, 40)
-        Me.lblStdLimitI.Size = New System.Drawing.Size(36, 18)
+        Me.lblStdLimitI.Location = New System.Drawing.Point(304, 40)
+        Me.lblStdLimitI.Size = New System.Drawing.Size(34, 18)
         Me.lblStdLimitI.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'ShapeContainer2
