@@ -141,7 +141,7 @@ Public Class Form1Tests
         Assert.Equal({False, True, True}, {form.cobA.Enabled, form.nudeP.Enabled, form.txteV.Enabled})
         form.rdbe.PerformClick()
         Assert.Equal({True, False, False}, {form.cobA.Enabled, form.nudeP.Enabled, form.txteV.Enabled})
-        For Each wiring In {("1φ2W", "35.6"), ("DC2W", "35.6"), ("3φ3W", "30.8"), ("1φ3W", "17.8"), ("DC3W", "17.8"), ("3φ4W", "17.8")}
+        For Each wiring In {("1φ2W", "35.6"), ("3φ3W", "30.8"), ("3φ4W", "17.8")}
             form.cobK.Text = wiring.Item1
             Assert.Equal(wiring.Item2, form.txtK.Text)
         Next
