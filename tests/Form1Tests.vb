@@ -198,6 +198,8 @@ Public Class Form1Tests
         form.グラフGToolStripMenuItem.PerformClick()
         Assert.True(Forms.Form7.Visible)
         Assert.Equal({"32", "0"}, {Forms.Form7.ALimitI14.Text, Forms.Form7.ALimitI200.Text})
+        form.cobCable.Text = "CVT"
+        Assert.Equal({"0", "85", "700"}, {Forms.Form7.ALimitI2.Text, Forms.Form7.ALimitI14.Text, Forms.Form7.ALimitI500.Text})
     End Sub
 
     <Fact>
