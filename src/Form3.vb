@@ -19,13 +19,11 @@ Partial Public Class Form3
         '
         Me.Label1.AutoSize = True
         Me.Label1.Location = New System.Drawing.Point(12, 16)
-        Me.Label1.Text = ""
         '
         'Label2
         '
         Me.Label2.AutoSize = True
         Me.Label2.Location = New System.Drawing.Point(12, 40)
-        Me.Label2.Text = ""
         '
         'Form3
         '
