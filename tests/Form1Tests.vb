@@ -35,9 +35,10 @@ Public Class Form1Tests
         Return closed
     End Function
 
-    Private Shared Sub CheckInput(form As Form1)
-        ClosingMsgBoxes(AddressOf form.入力チェックCToolStripMenuItem.PerformClick)
-    End Sub
+    ' ツール > 入力チェック; returns how many MsgBoxes it showed.
+    Private Shared Function CheckInput(form As Form1) As Integer
+        Return ClosingMsgBoxes(AddressOf form.入力チェックCToolStripMenuItem.PerformClick)
+    End Function
 
     Private Shared Sub Calculate(form As Form1)
         CheckInput(form)
@@ -61,13 +62,13 @@ Public Class Form1Tests
         Dim form = Start()
         form.nudL.Value = 0
         form.cobV.Text = "100"
-        Assert.Equal(2, ClosingMsgBoxes(AddressOf form.入力チェックCToolStripMenuItem.PerformClick))
+        Assert.Equal(2, CheckInput(form))
         Assert.False(form.btnCalc.Enabled)
         form.nudL.Value = 9
-        Assert.Equal(1, ClosingMsgBoxes(AddressOf form.入力チェックCToolStripMenuItem.PerformClick))
+        Assert.Equal(1, CheckInput(form))
         Assert.False(form.btnCalc.Enabled)
         form.cobV.Text = "200"
-        Assert.Equal(1, ClosingMsgBoxes(AddressOf form.入力チェックCToolStripMenuItem.PerformClick))
+        Assert.Equal(1, CheckInput(form))
         Assert.True(form.btnCalc.Enabled)
     End Sub
 
