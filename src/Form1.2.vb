@@ -402,6 +402,7 @@ Partial Public Class Form1
         ' error, a Byte is enough.
         bytNullErrorCount = 0
         bytLogicErrorCount = 0
+        btnCalc.Enabled = False
 
         ' The slots are reset on every run so that names found by an earlier check do not appear
         ' again once those fields have been filled.
@@ -535,8 +536,8 @@ Partial Public Class Form1
         MsgBox("入力ＯＫです。", MsgBoxStyle.Information)
         btnCalc.ForeColor = Color.Blue
 
-        ' The calculate button is enabled only here, so a calculation needs a check that found no
-        ' empty field and no logic error.
+        ' The calculate button is disabled at the start of each check and enabled only here, so a
+        ' calculation needs a check that found no empty field and no logic error.
         btnCalc.Enabled = True
 
     End Sub
@@ -617,8 +618,9 @@ Partial Public Class Form1
 #Region "電動機容量選択可能関数"
 
     ''' <summary>
-    ''' Refills the motor kW list for the current system and voltage. It is called whenever the
-    ''' checkbox, the system or the voltage changes.
+    ''' Refills the motor kW list for the current system and voltage, or disables and empties it
+    ''' when the checkbox is clear. It is called whenever the checkbox, the system or the voltage
+    ''' changes.
     ''' </summary>
     Private Sub EnabledSelectMotorKw()
 
@@ -637,6 +639,9 @@ Partial Public Class Form1
                 SetKwDataSet2()
                 Exit Sub
             End If
+        Else
+            cobMotor.Enabled = False
+            SetKwDataClear()
         End If
     End Sub
 #End Region

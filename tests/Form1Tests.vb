@@ -70,6 +70,9 @@ Public Class Form1Tests
         form.cobV.Text = "200"
         Assert.Equal(1, CheckInput(form))
         Assert.True(form.btnCalc.Enabled)
+        form.nudI.Value = 0
+        Assert.Equal(1, CheckInput(form))
+        Assert.False(form.btnCalc.Enabled)
     End Sub
 
     <Fact>
