@@ -247,10 +247,7 @@ Partial Public Class Form1
         ClearMsg()
     End Sub
 
-    ''' <summary>
-    ''' Wired to chkMotor.
-    ''' </summary>
-    Private Sub _MouseLeave(sender As System.Object, e As System.EventArgs) Handles chkMotor.MouseLeave
+    Private Sub chkMotor_MouseLeave(sender As System.Object, e As System.EventArgs) Handles chkMotor.MouseLeave
 
         ClearMsg()
     End Sub
@@ -299,9 +296,9 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Wired to nudeP, so the drop voltage follows both the percentage and the voltage selection.
+    ''' The drop voltage follows both the percentage and the voltage selection.
     ''' </summary>
-    Private Sub nudeV_ValueChanged(sender As System.Object, e As System.EventArgs) Handles nudeP.ValueChanged
+    Private Sub nudeP_ValueChanged(sender As System.Object, e As System.EventArgs) Handles nudeP.ValueChanged
 
         Call setDropVoltage()
 
