@@ -70,8 +70,8 @@ Partial Public Class Form1
     End Sub
 
     Private Sub JudgeDropV()
-        ' The allowed drop in percent grows with length. rgbTR selects the higher table.
-        If rgbTR.Checked = True Then
+        ' The allowed drop in percent grows with length. rdbTR selects the higher table.
+        If rdbTR.Checked = True Then
             Select Case nudL.Value
                 Case Is <= 60
                     bytStdDropV = 2

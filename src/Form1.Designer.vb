@@ -78,7 +78,7 @@ Partial Public Class Form1
         Me.rdbe = New System.Windows.Forms.RadioButton()
         Me.rdbA = New System.Windows.Forms.RadioButton()
         Me.GroupBox4 = New System.Windows.Forms.GroupBox()
-        Me.rgbTR = New System.Windows.Forms.RadioButton()
+        Me.rdbTR = New System.Windows.Forms.RadioButton()
         Me.rdbLS = New System.Windows.Forms.RadioButton()
         Me.GroupBox1 = New System.Windows.Forms.GroupBox()
         Me.Label1 = New System.Windows.Forms.Label()
@@ -255,18 +255,18 @@ Partial Public Class Form1
         '
         'GroupBox4
         '
-        Me.GroupBox4.Controls.Add(Me.rgbTR)
+        Me.GroupBox4.Controls.Add(Me.rdbTR)
         Me.GroupBox4.Controls.Add(Me.rdbLS)
         Me.GroupBox4.Location = New System.Drawing.Point(180, 27)
         Me.GroupBox4.Size = New System.Drawing.Size(168, 62)
         Me.GroupBox4.Text = "受電方式"
         '
-        'rgbTR
+        'rdbTR
         '
-        Me.rgbTR.AutoSize = True
-        Me.rgbTR.Checked = True
-        Me.rgbTR.Location = New System.Drawing.Point(10, 17)
-        Me.rgbTR.Text = "変圧器2次(高圧受電)"
+        Me.rdbTR.AutoSize = True
+        Me.rdbTR.Checked = True
+        Me.rdbTR.Location = New System.Drawing.Point(10, 17)
+        Me.rdbTR.Text = "変圧器2次(高圧受電)"
         '
         'rdbLS
         '
@@ -951,7 +951,7 @@ Partial Public Class Form1
     Friend WithEvents cobCondition As System.Windows.Forms.ComboBox
     Friend WithEvents Label46 As System.Windows.Forms.Label
     Friend WithEvents cobCable As System.Windows.Forms.ComboBox
-    Friend WithEvents rgbTR As System.Windows.Forms.RadioButton
+    Friend WithEvents rdbTR As System.Windows.Forms.RadioButton
     Friend WithEvents Label47 As System.Windows.Forms.Label
     Friend WithEvents lblLimitIJudge As System.Windows.Forms.Label
     Friend WithEvents rdbLS As System.Windows.Forms.RadioButton

@@ -82,7 +82,7 @@ Partial Public Class Form1
         Call strShowMessage(strMessage)
     End Sub
 
-    Private Sub rgbTR_MouseEnter(sender As System.Object, e As System.EventArgs) Handles rgbTR.MouseEnter
+    Private Sub rdbTR_MouseEnter(sender As System.Object, e As System.EventArgs) Handles rdbTR.MouseEnter
         strMessage = "変圧器2次(高圧)/低圧受電の何れかを選択下さい。"
         Call strShowMessage(strMessage)
     End Sub
@@ -183,7 +183,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub rgbTR_MouseLeave(sender As System.Object, e As System.EventArgs) Handles rgbTR.MouseLeave
+    Private Sub rdbTR_MouseLeave(sender As System.Object, e As System.EventArgs) Handles rdbTR.MouseLeave
 
 
         ClearMsg()

@@ -107,7 +107,7 @@ Public Class Form1Tests
         CheckInput(form)
         For Each band In {(60, "(2)", "(2)"), (61, "(5)", "(4)"), (121, "(6)", "(5)"), (201, "(7)", "(6)")}
             form.nudL.Value = band.Item1
-            form.rgbTR.Checked = True
+            form.rdbTR.Checked = True
             form.btnCalc.PerformClick()
             Assert.Equal(band.Item2, form.lblStdeV.Text)
             form.rdbLS.Checked = True
