@@ -22,19 +22,19 @@ Partial Public Class Form1
         If rdbe.Checked = True Then
             ' e = K·L·I / (1000·A). For example, K=35.6, L=50, I=20 and A=5.5 give 6.4727 V, which
             ' is 6.47% of 100 V.
-            lbleV.Text = Format(Val((txtK.Text)) * Val((nudL.Value)) * Val((nudI.Value)) / 1000 / Val(cobA.Text), "0.0000")
+            lbleV.Text = Format(Val(txtK.Text) * nudL.Value * nudI.Value / 1000 / Val(cobA.Text), "0.0000")
             lbleP.Text = Format(Val(lbleV.Text) / Val(cobV.Text) * 100, "0.0000")
         Else
             Dim sngCalcA As Single
             ' The value is rounded to four places before setA, so the displayed size and the
             ' chosen size agree.
-            sngCalcA = CType(Format(Val((txtK.Text)) * Val((nudL.Value)) * Val((nudI.Value)) / 1000 / Val(txteV.Text), "0.0000"), Single)
+            sngCalcA = CType(Format(Val(txtK.Text) * nudL.Value * nudI.Value / 1000 / Val(txteV.Text), "0.0000"), Single)
             lblcalcA.Text = CStr(sngCalcA)
             setA(sngCalcA)
         End If
     End Sub
 
-    Private Sub setA(ByVal sngCalcA As Object)
+    Private Sub setA(ByVal sngCalcA As Single)
         ' Overlapping bounds are safe because the first matching Case wins, so an exact 2 gives
         ' "2" and 2.1 rounds up to "3.5". Above 325 or below 0 falls to Case Else.
         Select Case sngCalcA
