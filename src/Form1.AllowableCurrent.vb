@@ -1,7 +1,7 @@
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-#Region "Phase２クラスで定義されないアクションの定義開始"
+#Region "許容電流設定関数"
     '許容電流表を表示 ☆20130616 
     Private Sub setLimitI()
         ' Finds the allowable current for the chosen cable, condition and size, shows it in
